@@ -1,5 +1,10 @@
 Partial Public Class Form4
     Inherits System.Windows.Forms.Form
+    Dim opgave(1, 1, 5) As String
+    Dim forkertsvar(3) As String
+    Dim hørigen As Boolean
+    Dim spillertur As Integer
+    Dim bogstaver, bogstaverspiller, bogstaverspiller1, bogstaverspiller2 As String
 
     ''' <summary>
     ''' Click handler for the play/replay button. It sets which answer row the current player may
