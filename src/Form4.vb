@@ -13,7 +13,7 @@ Partial Public Class Form4
     ''' letter-set blocks below are chosen only by Button11's colour and the text in
     ''' bogstaverspiller.
     ''' </summary>
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         ' P to Æ are the counters of the twelve wrong-answer loops below, one per layout in each
         ' of the three letter-set blocks. They have no meaning outside their own loop.
         Dim P, Q, R, S, Y, Z, A, Bo, B, C, D, Æ As Integer
@@ -2631,5 +2631,44 @@ Partial Public Class Form4
         End If
         ' Randomize with no argument seeds Rnd from the system timer, ready for the next click.
         Randomize()
+    End Sub
+
+    ''' <summary>
+    ''' Mode buttons: the clicked one is marked LightSkyBlue, which is what Button9_Click reads.
+    ''' Both rows are shown again, player 1 has the next turn and the open task is closed.
+    ''' </summary>
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click, Button12.Click, Button13.Click
+        Button17.BackColor = Color.DarkOrange
+        Button12.BackColor = Color.DarkOrange
+        Button13.BackColor = Color.DarkOrange
+        sender.BackColor = Color.LightSkyBlue
+        For Each knap As Button In {Button1, Button2, Button3, Button4, Button5, Button6, Button7, Button8}
+            knap.Visible = True
+        Next
+        spillertur = 2
+        hørigen = False
+        Button9.Text = "HØR"
+    End Sub
+
+    ''' <summary>
+    ''' Both players draw from the chosen set. A task stored by one set is not read by another.
+    ''' </summary>
+    Private Sub ComboBox2_TextChanged(sender As Object, e As EventArgs) Handles ComboBox2.TextChanged
+        bogstaverspiller1 = ComboBox2.Text
+        bogstaverspiller2 = ComboBox2.Text
+        hørigen = False
+        Button9.Text = "HØR"
+    End Sub
+
+    ''' <summary>
+    ''' Answer buttons. The right letter gives applause and closes the task, so the next click on
+    ''' Button9 draws a new letter. A wrong letter leaves the task open.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click
+        If hørigen = True And sender.Text = opgave(1, 1, 2) Then
+            My.Computer.Audio.Play(My.Resources.klap1, AudioPlayMode.Background)
+            hørigen = False
+            Button9.Text = "HØR"
+        End If
     End Sub
 End Class
