@@ -18,9 +18,9 @@ Partial Public Class Form4
         ' of the three letter-set blocks. They have no meaning outside their own loop.
         Dim P, Q, R, S, Y, Z, A, Bo, B, C, D, Æ As Integer
         ' Set to 1 when the right letter is lower case and 2 when it is upper case. It decides the
-        ' case of the wrong answers. Being local, it starts at 0 on every click, and it stays 0
-        ' for any character that is not among the 58 letters listed below.
-        Dim talerkonsonant As Integer
+        ' case of the wrong answers. Being local, it starts at 1 on every click, so any character
+        ' that is not among the 58 letters listed below gets lower-case wrong answers.
+        Dim talerkonsonant As Integer = 1
         ' Two-row mode: both answer rows are enabled. Only Enabled is set here, so Button5–Button8
         ' keep whatever Visible state they already had.
         If Button12.BackColor = Color.LightSkyBlue Then
@@ -1810,8 +1810,8 @@ Partial Public Class Form4
                         ' Uses the same 1–29 numbering as the alphabet blocks. The branch below
                         ' picks the case.
                         opgave(1, 1, 4) = Int(29 * Rnd() + 1)
-                        ' The right letter must be one of the 58 letters above for either case
-                        ' branch to fill opgave(1, 1, 5).
+                        ' Any right letter outside the 58 letters above keeps talerkonsonant at 1,
+                        ' so one of the two case branches always fills opgave(1, 1, 5).
                         If talerkonsonant = 1 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "a"

@@ -71,6 +71,17 @@ Public Class Form4Tests
     End Sub
 
     <Test>
+    Public Sub TypedNonLettersStillGetThreeWrongLetters()
+        For Each typed In {"", "5"}
+            Dim click As New Thread(Sub() Play("Udvalgte bogstaver", typed)) With {.IsBackground = True}
+            click.Start()
+            Assert.That(click.Join(10000), "the play button hangs on """ & typed & """")
+            Assert.That(Letters(Row1()).Count(Function(t) Small.Contains(t) And t <> ""), [Is].EqualTo(3), typed)
+            game.ComboBox2.Text = "TILSTAND"
+        Next
+    End Sub
+
+    <Test>
     Public Sub MixedSetKeepsEachRowInOneCase()
         For i = 1 To 20
             Play("Store/Små bogstaver")
