@@ -10,16 +10,16 @@ Public Class Form2
 
 
     ''' <summary>
-    ''' Handles a click on tile b1, not on the Button1 in the setup panel.
+    ''' Handles a click on tile b1.
     ''' </summary>
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles b1.Click
+    Private Sub b1_Click(sender As System.Object, e As System.EventArgs) Handles b1.Click
 
     End Sub
 
     ''' <summary>
     ''' Handles a click on tile b9.
     ''' </summary>
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles b9.Click
+    Private Sub b9_Click(sender As System.Object, e As System.EventArgs) Handles b9.Click
 
     End Sub
 
