@@ -20,7 +20,7 @@ Partial Public Class Form4
         ' Set to 1 when the right letter is lower case and 2 when it is upper case. It decides the
         ' case of the wrong answers. Being local, it starts at 1 on every click, so any character
         ' that is not among the 58 letters listed below gets lower-case wrong answers.
-        Dim talerkonsonant As Integer = 1
+        Dim bogstavstørrelse As Integer = 1
         ' Two-row mode: both answer rows are enabled. Only Enabled is set here, so Button5–Button8
         ' keep whatever Visible state they already had.
         If Button12.BackColor = Color.LightSkyBlue Then
@@ -1618,182 +1618,181 @@ Partial Public Class Form4
             ' After the first play, later clicks replay this letter.
             hørigen = True
             Button9.Text = "HØR IGEN"
-            ' Every lower-case letter sets talerkonsonant to 1, vowels and consonants alike. The
-            ' value only records the case.
+            ' Every lower-case letter sets bogstavstørrelse to 1, vowels and consonants alike.
             If opgave(1, 1, 2) = "a" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "b" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "c" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "d" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "e" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "f" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "g" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "h" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "i" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "j" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "k" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "l" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "m" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "n" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "o" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "p" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "q" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "r" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "s" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "t" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "u" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "v" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "w" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "x" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "y" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "z" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "æ" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "ø" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
             If opgave(1, 1, 2) = "å" Then
-                talerkonsonant = 1
+                bogstavstørrelse = 1
             End If
-            ' Every upper-case letter sets talerkonsonant to 2.
+            ' Every upper-case letter sets bogstavstørrelse to 2.
             If opgave(1, 1, 2) = "A" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "B" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "C" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "D" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "E" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "F" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "G" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "H" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "I" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "J" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "K" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "L" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "M" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "N" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "O" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "P" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "Q" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "R" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "S" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "T" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "U" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "V" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "W" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "X" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "Y" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "Z" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "Æ" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "Ø" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             If opgave(1, 1, 2) = "Å" Then
-                talerkonsonant = 2
+                bogstavstørrelse = 2
             End If
             Randomize()
             ' Layout number from 1 to 4, drawn anew on every click, as in the alphabet blocks.
@@ -1810,9 +1809,9 @@ Partial Public Class Form4
                         ' Uses the same 1–29 numbering as the alphabet blocks. The branch below
                         ' picks the case.
                         opgave(1, 1, 4) = Int(29 * Rnd() + 1)
-                        ' Any right letter outside the 58 letters above keeps talerkonsonant at 1,
+                        ' Any right letter outside the 58 letters above keeps bogstavstørrelse at 1,
                         ' so one of the two case branches always fills opgave(1, 1, 5).
-                        If talerkonsonant = 1 Then
+                        If bogstavstørrelse = 1 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "a"
                             End If
@@ -1903,7 +1902,7 @@ Partial Public Class Form4
                         End If
                         ' For an upper-case right letter, the wrong answers are upper case too, so
                         ' case never gives the answer away.
-                        If talerkonsonant = 2 Then
+                        If bogstavstørrelse = 2 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "A"
                             End If
@@ -2020,7 +2019,7 @@ Partial Public Class Form4
                     Do
                         opgave(1, 1, 4) = Int(29 * Rnd() + 1)
                         ' Lower-case table, numbered as in the alphabet blocks.
-                        If talerkonsonant = 1 Then
+                        If bogstavstørrelse = 1 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "a"
                             End If
@@ -2109,7 +2108,7 @@ Partial Public Class Form4
                                 opgave(1, 1, 5) = "å"
                             End If
                         End If
-                        If talerkonsonant = 2 Then
+                        If bogstavstørrelse = 2 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "A"
                             End If
@@ -2224,7 +2223,7 @@ Partial Public Class Form4
                 For D = 1 To 3
                     Do
                         opgave(1, 1, 4) = Int(29 * Rnd() + 1)
-                        If talerkonsonant = 1 Then
+                        If bogstavstørrelse = 1 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "a"
                             End If
@@ -2313,7 +2312,7 @@ Partial Public Class Form4
                                 opgave(1, 1, 5) = "å"
                             End If
                         End If
-                        If talerkonsonant = 2 Then
+                        If bogstavstørrelse = 2 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "A"
                             End If
@@ -2427,7 +2426,7 @@ Partial Public Class Form4
                 For Æ = 1 To 3
                     Do
                         opgave(1, 1, 4) = Int(29 * Rnd() + 1)
-                        If talerkonsonant = 1 Then
+                        If bogstavstørrelse = 1 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "a"
                             End If
@@ -2516,7 +2515,7 @@ Partial Public Class Form4
                                 opgave(1, 1, 5) = "å"
                             End If
                         End If
-                        If talerkonsonant = 2 Then
+                        If bogstavstørrelse = 2 Then
                             If opgave(1, 1, 4) = 1 Then
                                 opgave(1, 1, 5) = "A"
                             End If
